@@ -45,34 +45,33 @@ Partial Public Class Form1
     End Sub
 
     Public Sub openflv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openflv.Click
-        ' Read before any dialog opens, while the current directory is still the folder holding
-        ' the player files that are copied below.
+        ' The folder the program starts in, which holds the player files that are copied below.
         downloaddir = System.IO.Directory.GetCurrentDirectory()
         'store the name of the folder.
         namedfolder = folder.Text
         'check whether the directory exists, create it if it doesn't exists.
-        If Not System.IO.Directory.Exists("c:\" & namedfolder) Then
-            System.IO.Directory.CreateDirectory("c:\" & namedfolder)
+        If Not System.IO.Directory.Exists("c:/" & namedfolder) Then
+            System.IO.Directory.CreateDirectory("c:/" & namedfolder)
         End If
-        If Not System.IO.File.Exists("c:\" & namedfolder & "\" & "intro") Then
-            System.IO.Directory.CreateDirectory("c:\" & namedfolder & "\" & "intro")
+        If Not System.IO.File.Exists("c:/" & namedfolder & "/" & "intro") Then
+            System.IO.Directory.CreateDirectory("c:/" & namedfolder & "/" & "intro")
         End If
         ' Creates an empty intro list so the folder has one even if no intro files are picked. An
         ' existing list is left alone, so its entries remain.
-        If Not System.IO.File.Exists("c:\" & namedfolder & "\" & "introfilenames.txt") Then
-            introfilenames = System.IO.File.CreateText("c:\" & namedfolder & "\" & "introfilenames.txt")
+        If Not System.IO.File.Exists("c:/" & namedfolder & "/" & "introfilenames.txt") Then
+            introfilenames = System.IO.File.CreateText("c:/" & namedfolder & "/" & "introfilenames.txt")
             introfilenames.Close()
         End If
         ' File.Copy without overwrite throws if the target exists, so files already in the folder
         ' are kept as they are.
-        If Not System.IO.File.Exists("c:\" & namedfolder & "\" & "flvjukeboxTRIAL.swf") Then
-            System.IO.File.Copy(downloaddir & "\" & "flvjukeboxTRIAL.swf", "c:\" & namedfolder & "\" & "flvjukeboxTRIAL.swf")
+        If Not System.IO.File.Exists("c:/" & namedfolder & "/" & "flvjukeboxTRIAL.swf") Then
+            System.IO.File.Copy(downloaddir & "/" & "flvjukeboxTRIAL.swf", "c:/" & namedfolder & "/" & "flvjukeboxTRIAL.swf")
         End If
-        If Not System.IO.File.Exists("c:\" & namedfolder & "\" & "flvjukeboxTRIAL.html") Then
-            System.IO.File.Copy(downloaddir & "\" & "flvjukeboxTRIAL.html", "c:\" & namedfolder & "\" & "flvjukeboxTRIAL.html")
+        If Not System.IO.File.Exists("c:/" & namedfolder & "/" & "flvjukeboxTRIAL.html") Then
+            System.IO.File.Copy(downloaddir & "/" & "flvjukeboxTRIAL.html", "c:/" & namedfolder & "/" & "flvjukeboxTRIAL.html")
         End If
-        If Not System.IO.File.Exists("c:\" & namedfolder & "\" & "ClearOverAll.swf") Then
-            System.IO.File.Copy(downloaddir & "\" & "ClearOverAll.swf", "c:\" & namedfolder & "\" & "ClearOverAll.swf")
+        If Not System.IO.File.Exists("c:/" & namedfolder & "/" & "ClearOverAll.swf") Then
+            System.IO.File.Copy(downloaddir & "/" & "ClearOverAll.swf", "c:/" & namedfolder & "/" & "ClearOverAll.swf")
         End If
         ' Kept hidden until Go_Click fills in the web address.
         playerlocation.Visible = False
@@ -80,9 +79,8 @@ Partial Public Class Form1
         ' FileName is empty when the dialog is cancelled, so nothing is added or written.
         If Not openflvfiles.FileName = "" Then
             flvfiles.Items.AddRange(openflvfiles.FileNames)
-            ' Read after the dialog closes, because the dialog moves the current directory to the
-            ' folder the files were picked from.
-            flvcurrentdir = System.IO.Directory.GetCurrentDirectory()
+            ' The folder the files were picked from, read from the dialog's own file name.
+            flvcurrentdir = System.IO.Path.GetDirectoryName(openflvfiles.FileName)
             ' The loop starts at keepcount so files added on earlier clicks are not copied or
             ' written to the playlist a second time.
             For count = keepcount To (flvfiles.Items.Count - 1)
@@ -90,12 +88,12 @@ Partial Public Class Form1
                 Dim thisfilepath As String = flvfiles.Items(count)
                 Dim shortcurrentdir = flvcurrentdir.ToCharArray()
                 ' Strips the picked file's folder and the separator that follows it, leaving just
-                ' the file name. For example, with the current directory "C:\Videos" (9
+                ' the file name. For example, with the picked folder "C:\Videos" (9
                 ' characters) and "C:\Videos\clip.flv", removing 10 characters leaves "clip.flv".
                 ' That name is used both as the copy target and as the playlist entry.
                 Dim getfilpath = (thisfilepath.Remove(0, shortcurrentdir.Length + 1))
-                If Not System.IO.File.Exists("c:\" & namedfolder & "\" & getfilpath) Then
-                    System.IO.File.Copy(thisfilepath, "c:\" & namedfolder & "\" & getfilpath)
+                If Not System.IO.File.Exists("c:/" & namedfolder & "/" & getfilpath) Then
+                    System.IO.File.Copy(thisfilepath, "c:/" & namedfolder & "/" & getfilpath)
                 End If
                 'Xml output
                 ' add an entry node using attributes
@@ -125,15 +123,15 @@ Partial Public Class Form1
         introfilenames = System.IO.File.AppendText("c:/" & namedfolder & "/" & "introfilenames.txt")
         openintrofiles.ShowDialog()
         If Not openintrofiles.FileName = "" Then
-            introcurrentdir = System.IO.Directory.GetCurrentDirectory()
+            introcurrentdir = System.IO.Path.GetDirectoryName(openintrofiles.FileName)
             introfiles.Items.AddRange(openintrofiles.FileNames)
 
             For count2 = keepcount2 To introfiles.Items.Count - 1
                 Dim thisintropath As String = introfiles.Items(count2)
                 Dim introcurrentdirshort = introcurrentdir.ToCharArray()
                 Dim getintrofilepath = (thisintropath.Remove(0, introcurrentdirshort.Length + 1))
-                If Not System.IO.File.Exists("c:\" & namedfolder & "\" & "intro" & "\" & getintrofilepath) Then
-                    System.IO.File.Copy(thisintropath, "c:\" & namedfolder & "\" & "intro" & "\" & getintrofilepath)
+                If Not System.IO.File.Exists("c:/" & namedfolder & "/" & "intro" & "/" & getintrofilepath) Then
+                    System.IO.File.Copy(thisintropath, "c:/" & namedfolder & "/" & "intro" & "/" & getintrofilepath)
                 End If
                 ' Each entry appends, for example, "Var0=intro\a.jpg&Var1=intro\b.swf&". Numbering
                 ' carries on from earlier clicks because count2 starts at keepcount2.
@@ -186,7 +184,7 @@ Partial Public Class Form1
     Public Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The playlist is written to the root of C: for the whole session. The section element
         ' stays open until closexml_Click, so every entry from openflv_Click lands inside it.
-        mywriter = New System.Xml.XmlTextWriter("c:\flvfiles2.xml", Nothing)
+        mywriter = New System.Xml.XmlTextWriter("c:/flvfiles2.xml", Nothing)
         mywriter.WriteStartDocument()
         mywriter.WriteStartElement("section")
         mywriter.WriteAttributeString("name", "Music Videos")
@@ -198,7 +196,7 @@ Partial Public Class Form1
     End Sub
     Private Sub finish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles finish.Click
         ' Opens the local player page with the default handler for .html files.
-        Diagnostics.Process.Start("c:\" & namedfolder & "\flvjukeboxTRIAL.html")
+        Diagnostics.Process.Start("c:/" & namedfolder & "/flvjukeboxTRIAL.html")
         Me.Close()
         Exit Sub
     End Sub
@@ -236,8 +234,8 @@ Partial Public Class Form1
         closexml.Visible = False
         Label10.Visible = False
         ' File.Move does not overwrite, so any playlist already in the folder is deleted first.
-        If System.IO.File.Exists("c:\" & namedfolder & "\flvfiles2.xml") Then System.IO.File.Delete("c:\" & namedfolder & "\flvfiles2.xml")
-        System.IO.File.Move("c:\flvfiles2.xml", "c:\" & namedfolder & "\flvfiles2.xml")
+        If System.IO.File.Exists("c:/" & namedfolder & "/flvfiles2.xml") Then System.IO.File.Delete("c:/" & namedfolder & "/flvfiles2.xml")
+        System.IO.File.Move("c:/flvfiles2.xml", "c:/" & namedfolder & "/flvfiles2.xml")
     End Sub
 
     Private Sub playerlocation_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles playerlocation.LinkClicked
