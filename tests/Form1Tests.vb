@@ -119,8 +119,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact> Public Sub BrowsingFlvFilesSetsUpTheFolderAndAddsEachPickOnce()
-        Dim first = Made("a.flv", "b.flv")
-        Browse("openflv", FlvTitle, first)
+        Browse("openflv", FlvTitle, Made("a.flv", "b.flv"))
         Browse("openflv", FlvTitle, Made("c.flv"))
         For Each name In {"intro", "introfilenames.txt", "flvjukeboxTRIAL.swf", "flvjukeboxTRIAL.html", "ClearOverAll.swf"}
             Assert.True(File.Exists("c:/myplayer/" & name) OrElse Directory.Exists("c:/myplayer/" & name), name)
