@@ -230,6 +230,7 @@ Partial Public Class Form1
         Me.openflvfiles.Filter = "flv files (*.flv)|*.flv"
         Me.openflvfiles.InitialDirectory = "c:"
         Me.openflvfiles.Multiselect = True
+        Me.openflvfiles.RestoreDirectory = True
         Me.openflvfiles.Title = "Select flv files you want to play on your website"
         '
         'introfiles
@@ -249,6 +250,7 @@ Partial Public Class Form1
         Me.openintrofiles.Filter = "swf Files (*.swf)|*.swf|jpg Files (*.jpg)|*.jpg"
         Me.openintrofiles.InitialDirectory = "c:"
         Me.openintrofiles.Multiselect = True
+        Me.openintrofiles.RestoreDirectory = True
         Me.openintrofiles.Title = "Select intro files for your player"
         '
         'clearintrofiles

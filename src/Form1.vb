@@ -13,8 +13,7 @@ Partial Public Class Form1
     Public keepcount As Integer = 0
 
     ''' <summary>
-    ''' Number of introfiles entries already copied and written to introfilenames.txt. It also
-    ''' numbers the Var keys.
+    ''' Number of introfiles entries already copied and written to introfilenames.txt.
     ''' </summary>
     Public keepcount2 As Integer = 0
 
@@ -75,8 +74,10 @@ Partial Public Class Form1
         End If
         ' Kept hidden until Go_Click fills in the web address.
         playerlocation.Visible = False
+        ' The dialog keeps the last pick when cancelled, so FileName is emptied first. It is then
+        ' empty after a cancel, so nothing is added or written.
+        openflvfiles.FileName = ""
         openflvfiles.ShowDialog()
-        ' FileName is empty when the dialog is cancelled, so nothing is added or written.
         If Not openflvfiles.FileName = "" Then
             flvfiles.Items.AddRange(openflvfiles.FileNames)
             ' The folder the files were picked from, read from the dialog's own file name.
@@ -86,9 +87,10 @@ Partial Public Class Form1
             For count = keepcount To (flvfiles.Items.Count - 1)
 
                 Dim thisfilepath As String = flvfiles.Items(count)
-                Dim shortcurrentdir = flvcurrentdir.ToCharArray()
+                Dim shortcurrentdir = flvcurrentdir.TrimEnd(System.IO.Path.DirectorySeparatorChar).ToCharArray()
                 ' Strips the picked file's folder and the separator that follows it, leaving just
-                ' the file name. For example, with the picked folder "C:\Videos" (9
+                ' the file name. A drive root such as "C:\" already ends with the separator, so it
+                ' is trimmed off first. For example, with the picked folder "C:\Videos" (9
                 ' characters) and "C:\Videos\clip.flv", removing 10 characters leaves "clip.flv".
                 ' That name is used both as the copy target and as the playlist entry.
                 Dim getfilpath = (thisfilepath.Remove(0, shortcurrentdir.Length + 1))
@@ -114,13 +116,18 @@ Partial Public Class Form1
 
     Public Sub clearflv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearflv.Click
         flvfiles.Items.Clear()
+        keepcount = 0
     End Sub
 
     Public Sub openintro_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openintro.Click
+        ' The Var keys go on from the entries already in the list, one for each "&".
+        Dim written = System.IO.File.ReadAllText("c:/" & namedfolder & "/" & "introfilenames.txt").Split("&"c).Length - 1
         ' Opened in append mode so each browse adds to the entries already written. namedfolder is
         ' only set by openflv_Click, so that step has to run first. The writer is closed in both
         ' branches below so the file is not left open.
         introfilenames = System.IO.File.AppendText("c:/" & namedfolder & "/" & "introfilenames.txt")
+        ' Emptied first, as the dialog keeps the last pick when cancelled.
+        openintrofiles.FileName = ""
         openintrofiles.ShowDialog()
         If Not openintrofiles.FileName = "" Then
             introcurrentdir = System.IO.Path.GetDirectoryName(openintrofiles.FileName)
@@ -128,14 +135,15 @@ Partial Public Class Form1
 
             For count2 = keepcount2 To introfiles.Items.Count - 1
                 Dim thisintropath As String = introfiles.Items(count2)
-                Dim introcurrentdirshort = introcurrentdir.ToCharArray()
+                Dim introcurrentdirshort = introcurrentdir.TrimEnd(System.IO.Path.DirectorySeparatorChar).ToCharArray()
                 Dim getintrofilepath = (thisintropath.Remove(0, introcurrentdirshort.Length + 1))
                 If Not System.IO.File.Exists("c:/" & namedfolder & "/" & "intro" & "/" & getintrofilepath) Then
                     System.IO.File.Copy(thisintropath, "c:/" & namedfolder & "/" & "intro" & "/" & getintrofilepath)
                 End If
                 ' Each entry appends, for example, "Var0=intro\a.jpg&Var1=intro\b.swf&". Numbering
-                ' carries on from earlier clicks because count2 starts at keepcount2.
-                introfilenames.Write("Var" & count2 & "=" & "intro\" & getintrofilepath & "&")
+                ' carries on from the entries written before.
+                introfilenames.Write("Var" & written & "=" & "intro\" & getintrofilepath & "&")
+                written = written + 1
                 keepcount2 = keepcount2 + 1
             Next
             introfilenames.Close()
@@ -146,6 +154,7 @@ Partial Public Class Form1
 
     Public Sub clearintrofiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearintrofiles.Click
         introfiles.Items.Clear()
+        keepcount2 = 0
 
     End Sub
 
@@ -172,9 +181,6 @@ Partial Public Class Form1
         ' Gives the web address of the player page: the domain, then the folder name, then
         ' flvjukeboxTRIAL.html.
         playerlocation.Text = "http://" & domainname.Text & "/" & namedfolder & "/flvjukeboxTRIAL.html"
-        ' Application.Exit only asks the message loop to end, so the lines below still run and
-        ' open the FTP and C: windows.
-        Application.Exit()
         Diagnostics.Process.Start("ftp://" & username.Text & ":" & password.Text & "@" & ftplocal.Text)
         ' Opens the root of C: so the named folder can be dragged into the FTP window.
         Diagnostics.Process.Start("c://")
@@ -224,7 +230,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Closes the section element and the document. The writer cannot be used after this, so all
-    ''' flv files must be added first. The button is hidden so this runs only once.
+    ''' flv files must be added first. The button is hidden so this runs only once, and the flv
+    ''' browse button is turned off.
     ''' </summary>
     Private Sub closexml_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles closexml.Click
         mywriter.WriteEndElement()
@@ -233,6 +240,7 @@ Partial Public Class Form1
         mywriter.Close()
         closexml.Visible = False
         Label10.Visible = False
+        openflv.Enabled = False
         ' File.Move does not overwrite, so any playlist already in the folder is deleted first.
         If System.IO.File.Exists("c:/" & namedfolder & "/flvfiles2.xml") Then System.IO.File.Delete("c:/" & namedfolder & "/flvfiles2.xml")
         System.IO.File.Move("c:/flvfiles2.xml", "c:/" & namedfolder & "/flvfiles2.xml")

@@ -26,9 +26,6 @@ Public Class Form1Tests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         form.Dispose()
-        ' Takes the quit that Application.Exit in Go_Click leaves for this thread, which would
-        ' otherwise close the next test's dialogs at once.
-        Application.DoEvents()
         Directory.SetCurrentDirectory(home)
         Directory.Delete(work, True)
     End Sub
@@ -116,11 +113,15 @@ Public Class Form1Tests
         End Try
         Assert.True(address.Visible)
         Assert.Equal("http://www.example.com/myplayer/flvjukeboxTRIAL.html", address.Text)
+        Assert.True(form.Visible)
     End Sub
 
     <Fact> Public Sub BrowsingFlvFilesSetsUpTheFolderAndAddsEachPickOnce()
         Browse("openflv", FlvTitle, Made("a.flv", "b.flv"))
+        Browse("openflv", FlvTitle)
+        CType(Find("clearflv"), Button).PerformClick()
         Browse("openflv", FlvTitle, Made("c.flv"))
+        Assert.Equal({"c.flv"}, CType(Find("flvfiles"), ListBox).Items.Cast(Of String)().Select(Function(file) Path.GetFileName(file)))
         For Each name In {"intro", "introfilenames.txt", "flvjukeboxTRIAL.swf", "flvjukeboxTRIAL.html", "ClearOverAll.swf"}
             Assert.True(File.Exists("c:/myplayer/" & name) OrElse Directory.Exists("c:/myplayer/" & name), name)
         Next
@@ -142,13 +143,18 @@ Public Class Form1Tests
         Assert.False(File.Exists("c:/flvfiles2.xml"))
         Assert.False(Find("closexml").Visible)
         Assert.False(Find("Label10").Visible)
+        Assert.False(Find("openflv").Enabled)
     End Sub
 
     <Fact> Public Sub BrowsingIntroFilesCopiesThemAndNumbersTheListAcrossClicks()
+        Directory.CreateDirectory("c:/myplayer")
+        File.WriteAllText("c:/myplayer/introfilenames.txt", "Var0=intro\old.jpg&")
         Browse("openflv", FlvTitle)
         Browse("openintro", IntroTitle, Made("a.jpg", "b.swf"))
+        Browse("openintro", IntroTitle)
+        CType(Find("clearintrofiles"), Button).PerformClick()
         Browse("openintro", IntroTitle, Made("c.jpg"))
         Assert.Equal("c.jpg", File.ReadAllText("c:/myplayer/intro/c.jpg"))
-        Assert.Equal("Var0=intro\a.jpg&Var1=intro\b.swf&Var2=intro\c.jpg&", File.ReadAllText("c:/myplayer/introfilenames.txt"))
+        Assert.Equal("Var0=intro\old.jpg&Var1=intro\a.jpg&Var2=intro\b.swf&Var3=intro\c.jpg&", File.ReadAllText("c:/myplayer/introfilenames.txt"))
     End Sub
 End Class
