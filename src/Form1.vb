@@ -87,13 +87,13 @@ Partial Public Class Form1
             For count = keepcount To (flvfiles.Items.Count - 1)
 
                 Dim thisfilepath As String = flvfiles.Items(count)
-                Dim shortcurrentdir = flvcurrentdir.TrimEnd(System.IO.Path.DirectorySeparatorChar).ToCharArray()
+                Dim shortcurrentdir = flvcurrentdir.TrimEnd(System.IO.Path.DirectorySeparatorChar)
                 ' Strips the picked file's folder and the separator that follows it, leaving just
                 ' the file name. A drive root such as "C:\" already ends with the separator, so it
                 ' is trimmed off first. For example, with the picked folder "C:\Videos" (9
                 ' characters) and "C:\Videos\clip.flv", removing 10 characters leaves "clip.flv".
                 ' That name is used both as the copy target and as the playlist entry.
-                Dim getfilpath = (thisfilepath.Remove(0, shortcurrentdir.Length + 1))
+                Dim getfilpath = thisfilepath.Remove(0, shortcurrentdir.Length + 1)
                 If Not System.IO.File.Exists("c:/" & namedfolder & "/" & getfilpath) Then
                     System.IO.File.Copy(thisfilepath, "c:/" & namedfolder & "/" & getfilpath)
                 End If
@@ -135,8 +135,8 @@ Partial Public Class Form1
 
             For count2 = keepcount2 To introfiles.Items.Count - 1
                 Dim thisintropath As String = introfiles.Items(count2)
-                Dim introcurrentdirshort = introcurrentdir.TrimEnd(System.IO.Path.DirectorySeparatorChar).ToCharArray()
-                Dim getintrofilepath = (thisintropath.Remove(0, introcurrentdirshort.Length + 1))
+                Dim introcurrentdirshort = introcurrentdir.TrimEnd(System.IO.Path.DirectorySeparatorChar)
+                Dim getintrofilepath = thisintropath.Remove(0, introcurrentdirshort.Length + 1)
                 If Not System.IO.File.Exists("c:/" & namedfolder & "/" & "intro" & "/" & getintrofilepath) Then
                     System.IO.File.Copy(thisintropath, "c:/" & namedfolder & "/" & "intro" & "/" & getintrofilepath)
                 End If
