@@ -93,16 +93,16 @@ Partial Public Class Form1
                 ' is trimmed off first. For example, with the picked folder "C:\Videos" (9
                 ' characters) and "C:\Videos\clip.flv", removing 10 characters leaves "clip.flv".
                 ' That name is used both as the copy target and as the playlist entry.
-                Dim getfilpath = thisfilepath.Remove(0, shortcurrentdir.Length + 1)
-                If Not System.IO.File.Exists("c:/" & namedfolder & "/" & getfilpath) Then
-                    System.IO.File.Copy(thisfilepath, "c:/" & namedfolder & "/" & getfilpath)
+                Dim thisfilename = thisfilepath.Remove(0, shortcurrentdir.Length + 1)
+                If Not System.IO.File.Exists("c:/" & namedfolder & "/" & thisfilename) Then
+                    System.IO.File.Copy(thisfilepath, "c:/" & namedfolder & "/" & thisfilename)
                 End If
                 'Xml output
                 ' add an entry node using attributes
                 mywriter.WriteStartElement("entry")
                 ' The same file name is used for both Data and Selection.
-                mywriter.WriteAttributeString("Data", getfilpath)
-                mywriter.WriteAttributeString("Selection", getfilpath)
+                mywriter.WriteAttributeString("Data", thisfilename)
+                mywriter.WriteAttributeString("Selection", thisfilename)
                 mywriter.WriteEndElement()
 
                 keepcount = keepcount + 1
@@ -136,13 +136,13 @@ Partial Public Class Form1
             For count2 = keepcount2 To introfiles.Items.Count - 1
                 Dim thisintropath As String = introfiles.Items(count2)
                 Dim introcurrentdirshort = introcurrentdir.TrimEnd(System.IO.Path.DirectorySeparatorChar)
-                Dim getintrofilepath = thisintropath.Remove(0, introcurrentdirshort.Length + 1)
-                If Not System.IO.File.Exists("c:/" & namedfolder & "/" & "intro" & "/" & getintrofilepath) Then
-                    System.IO.File.Copy(thisintropath, "c:/" & namedfolder & "/" & "intro" & "/" & getintrofilepath)
+                Dim thisintroname = thisintropath.Remove(0, introcurrentdirshort.Length + 1)
+                If Not System.IO.File.Exists("c:/" & namedfolder & "/" & "intro" & "/" & thisintroname) Then
+                    System.IO.File.Copy(thisintropath, "c:/" & namedfolder & "/" & "intro" & "/" & thisintroname)
                 End If
                 ' Each entry appends, for example, "Var0=intro\a.jpg&Var1=intro\b.swf&". Numbering
                 ' carries on from the entries written before.
-                introfilenames.Write("Var" & written & "=" & "intro\" & getintrofilepath & "&")
+                introfilenames.Write("Var" & written & "=" & "intro\" & thisintroname & "&")
                 written = written + 1
                 keepcount2 = keepcount2 + 1
             Next
